@@ -1,0 +1,144 @@
+Imports System.Reflection
+Imports System.Collections.Concurrent
+Imports ILS_GPS_Approach_Creator_v1.My
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs every test body on one UI thread, where the program's default form instances live, answers
+''' the message boxes and modal dialogs the program opens, and gives each test fresh settings and
+''' folders.
+''' </summary>
+Friend Module Ui
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private uiThread As Threading.Thread
+    Private ReadOnly handled As New HashSet(Of Form)
+
+    ''' <summary>The text of every message box shown, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The modal dialogs shown, in order.</summary>
+    Public ReadOnly Dialogs As New List(Of Form)
+    ''' <summary>Answers a modal dialog once; a dialog still open afterwards is closed.</summary>
+    Public OnDialog As Action(Of Form)
+
+    ''' <summary>A fresh folder for this test's scenery, backup and saved-data folders.</summary>
+    Public Root As String
+    ''' <summary>The test output folder, laid out as the installed program.</summary>
+    Public ReadOnly AppFolder As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
+
+    Public ReadOnly Property Settings As MySettings
+        Get
+            Return MySettings.Default
+        End Get
+    End Property
+
+    Public ReadOnly Property Forms As MyProject.MyForms
+        Get
+            Return MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Runs body on the UI thread after closing every form and resetting the settings.</summary>
+    Public Sub Run(ByVal body As Action)
+        If uiThread Is Nothing Then
+            uiThread = New Threading.Thread(AddressOf Pump)
+            uiThread.SetApartmentState(Threading.ApartmentState.STA)
+            uiThread.IsBackground = True
+            uiThread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Using done As New Threading.ManualResetEventSlim()
+            work.Add(Sub()
+                         Try
+                             Fresh()
+                             body()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             OnDialog = Nothing
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.Wait()
+        End Using
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    Private Sub Pump()
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, AddressOf AnswerModal
+        timer.Start()
+        For Each job In work.GetConsumingEnumerable()
+            job()
+        Next
+    End Sub
+
+    ''' <summary>Answers the topmost modal form: a message box is read and closed, a dialog goes to OnDialog.</summary>
+    Private Sub AnswerModal(ByVal sender As Object, ByVal e As EventArgs)
+        Dim top As Form = Nothing
+        For Each f As Form In Application.OpenForms
+            If f.Modal AndAlso f.Visible Then top = f
+        Next
+        If top Is Nothing Then Exit Sub
+        If top.GetType().Name = "MessageBoxForm" Then
+            Messages.Add(CStr(top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(top)))
+            top.Close()
+        ElseIf handled.Add(top) Then
+            Dialogs.Add(top)
+            If OnDialog IsNot Nothing Then OnDialog(top) Else top.Close()
+        Else
+            top.Close()
+        End If
+    End Sub
+
+    Private Sub Fresh()
+        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+            f.Close()
+        Next
+        Messages.Clear()
+        Dialogs.Clear()
+        handled.Clear()
+        Root = Path.Combine(Path.GetTempPath(), "approach-tests", Guid.NewGuid().ToString("N"))
+        Settings.Reset()
+        Settings.FirstTimeUse = 1
+        Settings.FSPath1 = Folder("FS9 scenery")
+        Settings.BGLBackupPath = Folder("Backup BGL")
+        Settings.KeepXMLFilesPath = Folder("Backup XML")
+        Settings.SavedDataPath = Folder("Saved Data")
+        intAnotherRunwayFlag = 0
+        intSavedDataIsLoadedFlag = 0
+        intNumberOfApproaches = 0
+        boolSavedDataExtraIsLoaded = False
+        Environment.CurrentDirectory = AppFolder
+        For Each leftOver In Directory.GetFiles(Path.Combine(AppFolder, "BGLComp"))
+            If Not leftOver.EndsWith(".exe") Then File.Delete(leftOver)
+        Next
+    End Sub
+
+    ''' <summary>A new folder under this test's root.</summary>
+    Public Function Folder(ByVal name As String) As String
+        Return Directory.CreateDirectory(Path.Combine(Root, name)).FullName
+    End Function
+
+    ''' <summary>Opens the start page as the program does and points strAppPath at the installed layout.</summary>
+    Public Function OpenStartPage() As Form1
+        Forms.Form1.Show()
+        strAppPath = AppFolder
+        Return Forms.Form1
+    End Function
+
+    ''' <summary>Clicks a button, link or check box as the user does, through all of its handlers.</summary>
+    Public Sub Press(ByVal c As Control)
+        If TypeOf c Is LinkLabel Then
+            Dim link = DirectCast(c, LinkLabel)
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        End If
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The files of a folder, by name.</summary>
+    Public Function Names(ByVal folderPath As String, ByVal pattern As String) As String()
+        Return Directory.GetFiles(folderPath, pattern).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n).ToArray()
+    End Function
+
+End Module
