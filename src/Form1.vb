@@ -1006,6 +1006,9 @@ Public Class Form1
     ''' calling Close on a form that was never shown.
     ''' </summary>
     Public Function RefreshForms()
+        ' A new wizard run starts with the first runway, even after one cancelled while adding another.
+        intAnotherRunwayFlag = 0
+
         If formAirportInformation.Created = True Then
             ' Closed before the caller sets formAirportInformation.Visible, so the form the user
             ' then sees is a new instance.

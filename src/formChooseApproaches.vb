@@ -129,19 +129,19 @@ Public Class formChooseApproaches
         'Check that you're not using "FI..." as the GPS waypoint name
         If CheckBox1.Checked = True And CheckBox2.Checked = True Then
             ' This only runs when the ILS approach for the same end is also ticked.
-            If TextBox1.Text = "FI" & strReciprocalName & strReciprocalDesignator Then
+            If TextBox1.Text = "FI" & strBaseName & strBaseDesignator Then
                 PictureBox1.Visible = True
                 TextBox1.Focus()
-                MsgBox("You cannot use FI" & strReciprocalName & strReciprocalDesignator & " as the GPS waypoint name for Runway " & strReciprocalName & strReciprocalDesignator & ", as this waypoint name is being used for the ILS approach. Change the name to something else.")
+                MsgBox("You cannot use FI" & strBaseName & strBaseDesignator & " as the GPS waypoint name for Runway " & strBaseName & strBaseDesignator & ", as this waypoint name is being used for the ILS approach. Change the name to something else.")
                 Exit Sub
             End If
         End If
 
         If CheckBox3.Checked = True And CheckBox4.Checked = True Then
-            If TextBox2.Text = "FI" & strBaseName & strBaseDesignator Then
+            If TextBox2.Text = "FI" & strReciprocalName & strReciprocalDesignator Then
                 PictureBox2.Visible = True
                 TextBox2.Focus()
-                MsgBox("You cannot use FI" & strBaseName & strBaseDesignator & " as the GPS waypoint name for Runway " & strBaseName & strBaseDesignator & ", as this waypoint name is being used for the ILS approach. Change the name to something else.")
+                MsgBox("You cannot use FI" & strReciprocalName & strReciprocalDesignator & " as the GPS waypoint name for Runway " & strReciprocalName & strReciprocalDesignator & ", as this waypoint name is being used for the ILS approach. Change the name to something else.")
                 Exit Sub
             End If
         End If

@@ -13,6 +13,7 @@ Friend Module Ui
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private uiThread As Threading.Thread
     Private ReadOnly handled As New HashSet(Of Form)
+    Private dialogFailure As Exception
 
     ''' <summary>The text of every message box shown, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
@@ -52,6 +53,7 @@ Friend Module Ui
                          Try
                              Fresh()
                              body()
+                             If dialogFailure IsNot Nothing Then failure = dialogFailure
                          Catch ex As Exception
                              failure = ex
                          Finally
@@ -85,7 +87,17 @@ Friend Module Ui
             top.Close()
         ElseIf handled.Add(top) Then
             Dialogs.Add(top)
-            If OnDialog IsNot Nothing Then OnDialog(top) Else top.Close()
+            ' Answered from the dialog's own message loop, where this timer can still tick for the
+            ' message boxes the answer opens.
+            Dim answer = OnDialog
+            top.BeginInvoke(Sub()
+                                Try
+                                    If answer IsNot Nothing Then answer(top) Else top.Close()
+                                Catch ex As Exception
+                                    dialogFailure = ex
+                                    top.Close()
+                                End Try
+                            End Sub)
         Else
             top.Close()
         End If
@@ -98,6 +110,7 @@ Friend Module Ui
         Messages.Clear()
         Dialogs.Clear()
         handled.Clear()
+        dialogFailure = Nothing
         Root = Path.Combine(Path.GetTempPath(), "approach-tests", Guid.NewGuid().ToString("N"))
         Settings.Reset()
         Settings.FirstTimeUse = 1
@@ -141,4 +154,66 @@ Friend Module Ui
         Return Directory.GetFiles(folderPath, pattern).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n).ToArray()
     End Function
 
+End Module
+
+''' <summary>Walks the wizard from the start page as a user does.</summary>
+Friend Module Wizard
+
+    ''' <summary>Step 1: Seattle-Tacoma's reference point, 433 ft, 18 degrees east.</summary>
+    Public Sub EnterAirport(Optional ByVal elevation As String = "433", Optional ByVal unit As Integer = 0)
+        Dim airport = Forms.formAirportInformation
+        airport.TextBox1.Text = "KSEA"
+        airport.TextBox2.Text = "N47 26.99"
+        airport.TextBox3.Text = "W122 18.5"
+        airport.TextBox4.Text = elevation
+        airport.ComboBox1.SelectedIndex = unit
+        airport.TextBox5.Text = "18"
+        Press(airport.Button2)
+    End Sub
+
+    ''' <summary>Step 2: runway 16R/34L, 11901 ft, heading 180 true.</summary>
+    Public Sub EnterRunway(Optional ByVal number As String = "16", Optional ByVal designatorIndex As Integer = 3)
+        Dim runway = Forms.formRunwayInformation
+        runway.ComboBox1.SelectedItem = number
+        runway.ComboBox2.SelectedIndex = designatorIndex
+        runway.TextBox1.Text = "180"
+        runway.TextBox2.Text = "11901"
+        runway.TextBox5.Text = "N47 27.02"
+        runway.TextBox6.Text = "W122 18.49"
+        Press(runway.Button2)
+    End Sub
+
+    ''' <summary>Step 3: the region whose line starts with the code.</summary>
+    Public Sub EnterRegion(Optional ByVal code As String = "K1")
+        Dim region = Forms.form_ICAO_Region_Code
+        region.ComboBox1.SelectedIndex = region.ComboBox1.FindString(code & " ")
+        Press(region.Button2)
+    End Sub
+
+    ''' <summary>From the start page through step 4 with an ILS approach to 16R and a GPS approach to 34L.</summary>
+    Public Sub CreateApproaches()
+        Press(Forms.Form1.LinkLabel1)
+        EnterAirport()
+        EnterRunway()
+        EnterRegion()
+        Dim approaches = Forms.formChooseApproaches
+        approaches.CheckBox1.Checked = True
+        approaches.CheckBox4.Checked = True
+        Press(approaches.Button2)
+    End Sub
+
+    Public Function SavedData(ByVal name As String) As String
+        Return File.ReadAllText(Path.Combine(Settings.SavedDataPath, name & ".txt"))
+    End Function
+
+End Module
+
+''' <summary>Answers the start page's file dialog with a file, as a user types its name and clicks Open.</summary>
+Friend Module FileChooser
+    Public Sub ChooseFile(ByVal dialog As Form, ByVal fileName As String)
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim chooser = Forms.Form1.OpenFileDialog1
+        DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(chooser), ComboBox).Text = fileName
+        DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(chooser), Button).PerformClick()
+    End Sub
 End Module

@@ -1,0 +1,194 @@
+''' <summary>The wizard's steps 1 to 5: new approaches, reopened ones, another runway, Back and Cancel.</summary>
+Public Class WizardTests
+
+    <Fact>
+    Public Sub NewApproach_WritesTheXmlTheSavedDataAndTheMruEntry()
+        Run(Sub()
+                OpenStartPage()
+                CreateApproaches()
+                Assert.True(Forms.formAnotherRunway.Visible)
+                Dim xml = File.ReadAllText(Path.Combine(AppFolder, "BGLComp", "KSEA_16R_34L.xml"))
+                Assert.Contains("ident=""KSEA""", xml)
+                Assert.Contains("lat=""N47.449833""", xml)
+                Assert.Contains("lon=""W122.308333""", xml)
+                Assert.Contains("alt=""131.9784""", xml)
+                Assert.Contains("altitude=""2433F""", xml)
+                Assert.Contains("missedAltitude=""3433F""", xml)
+                Assert.Contains("fixRegion=""K1""", xml)
+                Assert.Contains("<Approach type=""ILS""" & vbCrLf & "   gpsOverlay=""FALSE""" & vbCrLf & "   runway=""16""" & vbCrLf & "   designator=""R""", xml)
+                Assert.Contains("waypointIdent=""WP34L""", xml)
+                Dim saved = SavedData("KSEA_16R_34L")
+                Assert.Contains("MagVar=18" & vbCrLf, saved)
+                Assert.Contains("ReciprocalName=34" & vbCrLf & "ReciprocalDesignator=L", saved)
+                Assert.Equal("KSEA_16R_34L", Settings.MRU1)
+                Assert.Equal("KSEA_16R_34L", Forms.Form1.LinkLabel3.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MruLink_ReopensTheWizardWithTheSavedValues()
+        Run(Sub()
+                OpenStartPage()
+                CreateApproaches()
+                Press(Forms.formAnotherRunway.Button5)
+                Press(Forms.Form1.LinkLabel3)
+                Dim airport = Forms.formAirportInformation
+                Assert.True(airport.Visible)
+                Assert.Equal("KSEA", airport.TextBox1.Text)
+                Assert.Equal("N47 26.99", airport.TextBox2.Text)
+                Assert.Equal("18", airport.TextBox5.Text)
+                Press(airport.Button2)
+                Assert.Equal("16", Forms.formRunwayInformation.ComboBox1.Text)
+                Assert.Equal("11901", Forms.formRunwayInformation.TextBox2.Text)
+                Press(Forms.formRunwayInformation.Button2)
+                Assert.StartsWith("K1 ", Forms.form_ICAO_Region_Code.ComboBox1.Text)
+                Press(Forms.form_ICAO_Region_Code.Button2)
+                Assert.True(Forms.formChooseApproaches.CheckBox1.Checked)
+                Assert.Equal("WP34L", Forms.formChooseApproaches.TextBox2.Text)
+                Assert.Equal(-18.0, intMagVar)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MruLink_ForAMissingFile_SaysSoAndStaysOnTheStartPage()
+        Run(Sub()
+                Settings.MRU1 = "KSEA_16R_34L"
+                Dim start = OpenStartPage()
+                Press(start.LinkLabel3)
+                Assert.Contains("Unable to find the Saved Data file", Messages.Single())
+                Assert.True(start.Visible)
+                Assert.False(Forms.formAirportInformation.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoadLink_OpensTheChosenSavedDataFile()
+        Run(Sub()
+                OpenStartPage()
+                CreateApproaches()
+                Press(Forms.formAnotherRunway.Button5)
+                Dim chosen = Path.Combine(Settings.SavedDataPath, "KSEA_16R_34L.txt")
+                OnDialog = Sub(dialog) ChooseFile(dialog, chosen)
+                strAirportICAO = ""
+                Press(Forms.Form1.LinkLabel2)
+                Assert.True(Forms.formAirportInformation.Visible)
+                Assert.Equal("KSEA", Forms.formAirportInformation.TextBox1.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnotherRunway_SkipsTheRegionAndWritesItsOwnFiles()
+        Run(Sub()
+                OpenStartPage()
+                CreateApproaches()
+                Press(Forms.formAnotherRunway.Button1)
+                EnterRunway("09", 0)
+                Assert.True(Forms.formChooseApproaches.Visible)
+                Assert.False(Forms.form_ICAO_Region_Code.Visible)
+                Forms.formChooseApproaches.CheckBox2.Checked = True
+                Press(Forms.formChooseApproaches.Button2)
+                Assert.Equal({"KSEA_09_27.xml", "KSEA_16R_34L.xml"}, Names(Path.Combine(AppFolder, "BGLComp"), "*.xml"))
+                Dim xml = File.ReadAllText(Path.Combine(AppFolder, "BGLComp", "KSEA_09_27.xml"))
+                Assert.Contains("waypointIdent=""WP09""", xml)
+                Assert.Contains("designator=""NONE""", xml)
+                Assert.Contains("BaseName=09" & vbCrLf, SavedData("KSEA_09_27"))
+                Assert.Equal("KSEA_16R_34L", Settings.MRU2)
+                Press(Forms.formAnotherRunway.Button1)
+                Press(Forms.formRunwayInformation.Button3)
+                Press(Forms.Form1.LinkLabel1)
+                EnterAirport()
+                EnterRunway()
+                Assert.True(Forms.form_ICAO_Region_Code.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BackAndCancel_ReturnToThePreviousStepAndTheStartPage()
+        Run(Sub()
+                OpenStartPage()
+                Press(Forms.Form1.LinkLabel1)
+                EnterAirport()
+                Press(Forms.formRunwayInformation.Button1)
+                Assert.True(Forms.formAirportInformation.Visible)
+                Assert.Equal("KSEA", Forms.formAirportInformation.TextBox1.Text)
+                Press(Forms.formAirportInformation.Button2)
+                EnterRunway()
+                Press(Forms.form_ICAO_Region_Code.Button3)
+                Assert.True(Forms.Form1.Visible)
+                Assert.False(Forms.form_ICAO_Region_Code.Visible)
+                CreateApproaches()
+                Press(Forms.formAnotherRunway.Button4)
+                Assert.True(Forms.formChooseApproaches.Visible)
+                Assert.Empty(Names(Path.Combine(AppFolder, "BGLComp"), "*.xml"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RunwayStep_GivesTheReciprocalEnd()
+        Run(Sub()
+                Dim runway = Forms.formRunwayInformation
+                Assert.Equal("34", runway.ReciprocalRunwayName("16"))
+                Assert.Equal("36", runway.ReciprocalRunwayName("18"))
+                Assert.Equal("01", runway.ReciprocalRunwayName("19"))
+                Assert.Equal("R", runway.ReciprocalRunwayDesignator("L"))
+                Assert.Equal("L", runway.ReciprocalRunwayDesignator("R"))
+                Assert.Equal("C", runway.ReciprocalRunwayDesignator("C"))
+                Assert.Equal("", runway.ReciprocalRunwayDesignator(""))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MetreEntries_AreKeptInMetresAndTheAltitudesInFeet()
+        Run(Sub()
+                OpenStartPage()
+                Press(Forms.Form1.LinkLabel1)
+                EnterAirport("100", 1)
+                Assert.Equal(100.0, intAirportAltitude)
+                Assert.Equal(2328.0, intApproachAltitude)
+                Assert.Equal(3328.0, intGoAroundAltitude)
+                Dim runway = Forms.formRunwayInformation
+                runway.ComboBox4.SelectedIndex = 1
+                runway.TextBox3.Text = "300"
+                EnterRunway()
+                Assert.Equal(11901 * 0.3048, intRunwayLength, 6)
+                Assert.Equal(300.0, intBaseDisplacedThreshold)
+                Assert.Equal(0.0, intReciprocalTrueHeading)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BlankOrNonNumericBox_StopsNext()
+        Run(Sub()
+                OpenStartPage()
+                Press(Forms.Form1.LinkLabel1)
+                Dim airport = Forms.formAirportInformation
+                Press(airport.Button2)
+                Assert.True(airport.PictureBox1.Visible)
+                EnterAirport("four hundred")
+                Assert.False(airport.PictureBox1.Visible)
+                Assert.True(airport.PictureBox4.Visible)
+                Assert.Equal(2, Messages.Count)
+                Assert.True(airport.Visible)
+                Assert.False(Forms.formRunwayInformation.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ApproachStep_RefusesAGpsNameTakenByTheIlsApproachOfTheSameEnd()
+        Run(Sub()
+                OpenStartPage()
+                Press(Forms.Form1.LinkLabel1)
+                EnterAirport()
+                EnterRunway()
+                EnterRegion()
+                Dim approaches = Forms.formChooseApproaches
+                approaches.CheckBox1.Checked = True
+                approaches.CheckBox2.Checked = True
+                approaches.TextBox1.Text = "FI16R"
+                Press(approaches.Button2)
+                Assert.Contains("You cannot use FI16R as the GPS waypoint name for Runway 16R", Messages.Single())
+                Assert.False(Forms.formAnotherRunway.Visible)
+            End Sub)
+    End Sub
+
+End Class
