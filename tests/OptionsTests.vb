@@ -54,4 +54,151 @@ Public Class OptionsTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub BackupBglFolder_OkRefusesAMissingPath_AndCompileBacksUpIntoTheNewOne()
+        Run(Sub()
+                Dim backup = Folder("New BGL backup")
+                OnDialog = Sub(d)
+                               Dim dialog = DirectCast(d, formOptionsBackupBGLFiles)
+                               Assert.Equal(Settings.BGLBackupPath, dialog.TextBox1.Text)
+                               dialog.TextBox1.Text = Path.Combine(Root, "gone")
+                               Press(dialog.Button2)
+                               Assert.True(dialog.PictureBox1.Visible)
+                               dialog.TextBox1.Text = backup
+                               Press(dialog.Button2)
+                           End Sub
+                Press(OpenStartPage().LinkLabel25)
+                Assert.Contains("does not exist", Messages.Single())
+                Assert.Equal(backup, Settings.BGLBackupPath)
+                CreateApproaches()
+                Press(Forms.formAnotherRunway.Button3)
+                Press(Forms.formCompile.Button1)
+                Assert.Equal({"KSEA_16R_34L.bgl"}, Names(backup, "*.bgl"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BackupXmlFolder_ChecksThePathOnlyWhileCopiesAreKept()
+        Run(Sub()
+                Dim gone = Path.Combine(Root, "gone")
+                OnDialog = Sub(d)
+                               Dim dialog = DirectCast(d, formOptionsBackupXMLFiles)
+                               dialog.CheckBox1.Checked = True
+                               dialog.TextBox1.Text = gone
+                               Press(dialog.Button2)
+                               Assert.True(dialog.PictureBox1.Visible)
+                               dialog.CheckBox1.Checked = False
+                               Press(dialog.Button2)
+                           End Sub
+                Press(OpenStartPage().LinkLabel26)
+                Assert.Equal(1, Messages.Count)
+                Assert.False(Settings.KeepXMLFiles)
+                Assert.Equal(gone, Settings.KeepXMLFilesPath)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedDataFolder_IsWhereTheNextApproachIsSaved()
+        Run(Sub()
+                Dim saved = Folder("New saved data")
+                OnDialog = Sub(d)
+                               Dim dialog = DirectCast(d, formOptionsSavedDataFiles)
+                               dialog.TextBox1.Text = Path.Combine(Root, "gone")
+                               Press(dialog.Button2)
+                               Assert.True(dialog.PictureBox1.Visible)
+                               dialog.TextBox1.Text = saved
+                               Press(dialog.Button2)
+                           End Sub
+                Press(OpenStartPage().LinkLabel32)
+                Assert.Contains("does not exist", Messages.Single())
+                CreateApproaches()
+                Assert.Equal({"KSEA_16R_34L.txt"}, Names(saved, "*.txt"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FormBehaviour_OpensTheStartPageWhereExitLeftIt()
+        Run(Sub()
+                Settings.StartLocationTop = 123
+                Settings.StartLocationLeft = 45
+                OnDialog = Sub(d)
+                               Dim dialog = DirectCast(d, formOptionsFormBehaviour)
+                               Assert.True(dialog.RadioButton1.Checked)
+                               dialog.RadioButton2.Checked = True
+                               Press(dialog.Button2)
+                           End Sub
+                Press(OpenStartPage().LinkLabel28)
+                Assert.False(Settings.StartLocationReset)
+                Forms.Form1.Close()
+                Dim start = OpenStartPage()
+                Assert.Equal(123, start.Top)
+                Assert.Equal(45, start.Left)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ToolTipsAndHelp_TurnOffTheToolTipsAndHideTheHelpOnTheWizardPages()
+        Run(Sub()
+                OnDialog = Sub(d)
+                               Dim dialog = DirectCast(d, formOptionsToolTipsAndHelp)
+                               dialog.CheckBox1.Checked = False
+                               dialog.NumericUpDown1.Value = 20
+                               dialog.NumericUpDown2.Value = 2
+                               dialog.CheckBox2.Checked = True
+                               Press(dialog.Button2)
+                           End Sub
+                Press(OpenStartPage().LinkLabel29)
+                Press(Forms.Form1.LinkLabel1)
+                Dim airport = Forms.formAirportInformation
+                Assert.False(airport.ToolTip1.Active)
+                Assert.Equal(20000, airport.ToolTip1.AutoPopDelay)
+                Assert.Equal(2000, airport.ToolTip1.InitialDelay)
+                Assert.False(airport.Label2.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GpsWaypoints_GiveStepFourItsDefaultNameAndDistance_AndTheRButtonARandomName()
+        Run(Sub()
+                OnDialog = Sub(d)
+                               Dim dialog = DirectCast(d, formOptionsGPSWaypoints)
+                               dialog.TextBox1.Text = "GP"
+                               dialog.TextBox2.Text = "five"
+                               Press(dialog.Button2)
+                               Assert.True(dialog.PictureBox1.Visible)
+                               dialog.TextBox2.Text = "5"
+                               dialog.ComboBox1.SelectedIndex = 2
+                               Press(dialog.Button2)
+                           End Sub
+                Press(OpenStartPage().LinkLabel31)
+                Assert.Contains("as a number", Messages.Single())
+                Press(Forms.Form1.LinkLabel1)
+                EnterAirport()
+                EnterRunway()
+                EnterRegion()
+                Dim approaches = Forms.formChooseApproaches
+                Assert.Equal("GP16R", approaches.TextBox1.Text)
+                Assert.Equal("5", approaches.TextBox3.Text)
+                Assert.Equal("km", approaches.ComboBox1.Text)
+                Press(approaches.Button4)
+                Assert.Matches("^[A-Z]{5}$", approaches.TextBox1.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub About_ShowsTheProgramAndOkReturnsToTheStartPage()
+        Run(Sub()
+                OnDialog = Sub(d)
+                               Dim about = DirectCast(d, formAbout)
+                               Assert.Equal("ILS and GPS Approach Creator", about.Label1.Text)
+                               about.Top = 77
+                               Press(about.Button1)
+                           End Sub
+                Dim start = OpenStartPage()
+                Press(start.LinkLabel22)
+                Assert.IsType(Of formAbout)(Dialogs.Single())
+                Assert.Equal(77, start.Top)
+            End Sub)
+    End Sub
+
 End Class
