@@ -45,7 +45,7 @@ Public Class formRunwayInformation
     ''' The number of the opposite runway end: number + 18, wrapped into 01 to 36. For example 16
     ''' gives 34, 18 gives 36 and 19 gives 01. An empty name gives an empty result.
     ''' </summary>
-    Public Function ReciprocalRunwayName(ByVal strName As String) As String
+    Private Function ReciprocalRunwayName(ByVal strName As String) As String
         If IsNumeric(strName) = False Then
             Return ""
         End If
@@ -59,7 +59,7 @@ Public Class formRunwayInformation
     ''' <summary>
     ''' The designator of the opposite runway end: L and R swap, C and no designator stay.
     ''' </summary>
-    Public Function ReciprocalRunwayDesignator(ByVal strDesignator As String) As String
+    Private Function ReciprocalRunwayDesignator(ByVal strDesignator As String) As String
         If strDesignator = "L" Then
             Return "R"
         End If

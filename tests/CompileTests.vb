@@ -57,4 +57,25 @@ Public Class CompileTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Compile_WithOneOfTwoFilesFailing_CopiesTheOtherAndNamesTheFailedOne()
+        Run(Sub()
+                OpenStartPage()
+                CreateApproaches()
+                Press(Forms.formAnotherRunway.Button1)
+                EnterRunway("09", 0)
+                Forms.formChooseApproaches.CheckBox2.Checked = True
+                Press(Forms.formChooseApproaches.Button2)
+                Dim xmlFile = Path.Combine(AppFolder, "BGLComp", "KSEA_09_27.xml")
+                File.WriteAllText(xmlFile, File.ReadAllText(xmlFile).Replace("lat=""N47.4498", "lat=""X47.4498"))
+                Press(Forms.formAnotherRunway.Button3)
+                Forms.formCompile.CheckBox1.Checked = True
+                Press(Forms.formCompile.Button1)
+                Assert.Contains("combined into 2 XML files. Of these, 1 were successfully compiled into BGL files, and 1 failed to compile", Forms.formCompile.TextBox2.Text)
+                Assert.Contains("failed to compile are as follows:" & vbCrLf & vbCrLf & "   KSEA_09_27", Forms.formCompile.TextBox2.Text)
+                Assert.Equal({"KSEA_16R_34L.bgl"}, Names(Settings.FSPath1, "*.bgl"))
+                Assert.DoesNotContain("CopyToFSInstallation1", SavedData("KSEA_09_27"))
+            End Sub)
+    End Sub
+
 End Class

@@ -48,21 +48,20 @@ Friend Module Ui
             uiThread.Start()
         End If
         Dim failure As Exception = Nothing
-        Using done As New Threading.ManualResetEventSlim()
-            work.Add(Sub()
-                         Try
-                             Fresh()
-                             body()
-                             If dialogFailure IsNot Nothing Then failure = dialogFailure
-                         Catch ex As Exception
-                             failure = ex
-                         Finally
-                             OnDialog = Nothing
-                             done.Set()
-                         End Try
-                     End Sub)
-            done.Wait()
-        End Using
+        Dim done As New Threading.ManualResetEventSlim()
+        work.Add(Sub()
+                     Try
+                         Fresh()
+                         body()
+                         If dialogFailure IsNot Nothing Then failure = dialogFailure
+                     Catch ex As Exception
+                         failure = ex
+                     Finally
+                         OnDialog = Nothing
+                         done.Set()
+                     End Try
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("The test did not finish within a minute; a dialog may have been left open.")
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 

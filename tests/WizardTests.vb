@@ -124,16 +124,20 @@ Public Class WizardTests
     End Sub
 
     <Fact>
-    Public Sub RunwayStep_GivesTheReciprocalEnd()
+    Public Sub RunwayStep_ShowsTheReciprocalEnd()
         Run(Sub()
                 Dim runway = Forms.formRunwayInformation
-                Assert.Equal("34", runway.ReciprocalRunwayName("16"))
-                Assert.Equal("36", runway.ReciprocalRunwayName("18"))
-                Assert.Equal("01", runway.ReciprocalRunwayName("19"))
-                Assert.Equal("R", runway.ReciprocalRunwayDesignator("L"))
-                Assert.Equal("L", runway.ReciprocalRunwayDesignator("R"))
-                Assert.Equal("C", runway.ReciprocalRunwayDesignator("C"))
-                Assert.Equal("", runway.ReciprocalRunwayDesignator(""))
+                runway.ComboBox1.SelectedItem = "19"
+                runway.ComboBox2.SelectedItem = "L"
+                Assert.Equal("Other end: Runway 01R", runway.Label3.Text)
+                runway.ComboBox1.SelectedItem = "18"
+                runway.ComboBox2.SelectedItem = "C"
+                Assert.Equal("Other end: Runway 36C", runway.Label3.Text)
+                runway.ComboBox1.SelectedItem = "16"
+                runway.ComboBox2.SelectedItem = "R"
+                Assert.Equal("Other end: Runway 34L", runway.Label3.Text)
+                runway.ComboBox2.SelectedIndex = 0
+                Assert.Equal("Other end: Runway 34", runway.Label3.Text)
             End Sub)
     End Sub
 
@@ -174,7 +178,7 @@ Public Class WizardTests
     End Sub
 
     <Fact>
-    Public Sub ApproachStep_RefusesAGpsNameTakenByTheIlsApproachOfTheSameEnd()
+    Public Sub ApproachStep_RefusesNoApproachAndAGpsNameTakenByTheIlsApproachOfTheSameEnd()
         Run(Sub()
                 OpenStartPage()
                 Press(Forms.Form1.LinkLabel1)
@@ -182,12 +186,75 @@ Public Class WizardTests
                 EnterRunway()
                 EnterRegion()
                 Dim approaches = Forms.formChooseApproaches
+                Press(approaches.Button2)
+                Assert.Equal("You must choose at least one appoach to continue", Messages(0))
                 approaches.CheckBox1.Checked = True
                 approaches.CheckBox2.Checked = True
                 approaches.TextBox1.Text = "FI16R"
                 Press(approaches.Button2)
-                Assert.Contains("You cannot use FI16R as the GPS waypoint name for Runway 16R", Messages.Single())
+                Assert.Contains("You cannot use FI16R as the GPS waypoint name for Runway 16R", Messages(1))
                 Assert.False(Forms.formAnotherRunway.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SouthernAndEasternCoordinates_PutTheWaypointsOnTheApproachSide()
+        Run(Sub()
+                OpenStartPage()
+                Press(Forms.Form1.LinkLabel1)
+                Dim airport = Forms.formAirportInformation
+                airport.TextBox1.Text = "YSSY"
+                airport.TextBox2.Text = "S33:56:46"
+                airport.TextBox3.Text = "E151 10.63"
+                airport.TextBox4.Text = "21"
+                airport.TextBox5.Text = "12.8"
+                Press(airport.Button2)
+                Assert.Equal("S33.946111", strAirportReferenceLatitude)
+                Assert.Equal("E151.177166", strAirportReferenceLongitude)
+                Dim runway = Forms.formRunwayInformation
+                runway.ComboBox1.SelectedItem = "16"
+                runway.TextBox1.Text = "167"
+                runway.TextBox2.Text = "12999"
+                runway.TextBox5.Text = "S33 57"
+                runway.TextBox6.Text = "E151 10.8"
+                Press(runway.Button2)
+                EnterRegion("YS")
+                Forms.formChooseApproaches.CheckBox2.Checked = True
+                Press(Forms.formChooseApproaches.Button2)
+                Dim xml = File.ReadAllText(Path.Combine(AppFolder, "BGLComp", "YSSY_16_34.xml"))
+                Dim waypoint = Text.RegularExpressions.Regex.Match(xml, "waypointIdent=""WP16""\s+lat=""S([\d.]+)""\s+lon=""E([\d.]+)""")
+                Assert.True(waypoint.Success, xml)
+                Assert.InRange(CDbl(waypoint.Groups(1).Value), 33.8, 33.94)
+                Assert.InRange(CDbl(waypoint.Groups(2).Value), 151.14, 151.16)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SameApproachAgain_MovesItsMruEntryToTheTopWithoutADuplicate()
+        Run(Sub()
+                Settings.MRU1 = "EGLL_09L_27R"
+                Settings.MRU2 = "KSEA_16R_34L"
+                Settings.MRU3 = "LFPG_08L_26R"
+                OpenStartPage()
+                CreateApproaches()
+                Assert.Equal({"KSEA_16R_34L", "EGLL_09L_27R", "LFPG_08L_26R", ""}, {Settings.MRU1, Settings.MRU2, Settings.MRU3, Settings.MRU4})
+                Assert.False(Forms.Form1.LinkLabel6.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CreateLink_WithASceneryFolderGone_SendsTheUserToTheSceneryFolders()
+        Run(Sub()
+                Settings.FSPath1 = Path.Combine(Root, "gone")
+                OnDialog = Sub(dialog)
+                               Assert.True(DirectCast(dialog, formOptionsFSPath).PictureBox1.Visible)
+                               dialog.Close()
+                           End Sub
+                Dim start = OpenStartPage()
+                Press(start.LinkLabel1)
+                Assert.Contains("Scenery Folders appears to no longer exist", Messages.Single())
+                Assert.IsType(Of formOptionsFSPath)(Dialogs.Single())
+                Assert.False(Forms.formAirportInformation.Visible)
             End Sub)
     End Sub
 
