@@ -22,6 +22,7 @@ Partial Class formOptionsBackupXMLFiles
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
         Me.Button3 = New System.Windows.Forms.Button
@@ -31,6 +32,7 @@ Partial Class formOptionsBackupXMLFiles
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -42,6 +44,7 @@ Partial Class formOptionsBackupXMLFiles
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 4
         Me.Button1.Text = "Cancel"
+        Me.ToolTip1.SetToolTip(Me.Button1, "Click to close this window without saving your changes")
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -51,6 +54,7 @@ Partial Class formOptionsBackupXMLFiles
         Me.Button2.Size = New System.Drawing.Size(75, 23)
         Me.Button2.TabIndex = 3
         Me.Button2.Text = "OK"
+        Me.ToolTip1.SetToolTip(Me.Button2, "Click to save your changes and close this window")
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -60,6 +64,7 @@ Partial Class formOptionsBackupXMLFiles
         Me.Button3.Size = New System.Drawing.Size(75, 23)
         Me.Button3.TabIndex = 2
         Me.Button3.Text = "Browse"
+        Me.ToolTip1.SetToolTip(Me.Button3, "Click to choose a folder")
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Label1
@@ -142,4 +147,5 @@ Partial Class formOptionsBackupXMLFiles
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 End Class

@@ -22,12 +22,14 @@ Partial Class formOptionsFormBehaviour
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.RadioButton1 = New System.Windows.Forms.RadioButton
         Me.RadioButton2 = New System.Windows.Forms.RadioButton
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.SuspendLayout()
         '
         'Button1
@@ -38,6 +40,7 @@ Partial Class formOptionsFormBehaviour
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 3
         Me.Button1.Text = "Cancel"
+        Me.ToolTip1.SetToolTip(Me.Button1, "Click to close this window without saving your changes")
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -47,6 +50,7 @@ Partial Class formOptionsFormBehaviour
         Me.Button2.Size = New System.Drawing.Size(75, 23)
         Me.Button2.TabIndex = 2
         Me.Button2.Text = "OK"
+        Me.ToolTip1.SetToolTip(Me.Button2, "Click to save your changes and close this window")
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Label1
@@ -118,4 +122,5 @@ Partial Class formOptionsFormBehaviour
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 End Class

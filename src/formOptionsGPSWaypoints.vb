@@ -6,6 +6,11 @@ Public Class formOptionsGPSWaypoints
 
     Private Sub formOptionsGPSWaypoints_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.icon12
+        If My.Settings.ToolTipsEnabled = False Then
+            ToolTip1.Active = False
+        End If
+        ToolTip1.AutoPopDelay = My.Settings.ToolTipsDuration * 1000
+        ToolTip1.InitialDelay = My.Settings.ToolTipInitialDelay * 1000
         PictureBox1.Visible = False
         TextBox1.Text = My.Settings.GPSWptPrefix
         TextBox2.Text = My.Settings.GPSWptDistance

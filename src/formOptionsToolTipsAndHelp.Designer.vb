@@ -22,6 +22,7 @@ Partial Class formOptionsToolTipsAndHelp
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
@@ -32,6 +33,7 @@ Partial Class formOptionsToolTipsAndHelp
         Me.NumericUpDown2 = New System.Windows.Forms.NumericUpDown
         Me.Label4 = New System.Windows.Forms.Label
         Me.CheckBox2 = New System.Windows.Forms.CheckBox
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -44,6 +46,7 @@ Partial Class formOptionsToolTipsAndHelp
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 5
         Me.Button1.Text = "Cancel"
+        Me.ToolTip1.SetToolTip(Me.Button1, "Click to close this window without saving your changes")
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -53,6 +56,7 @@ Partial Class formOptionsToolTipsAndHelp
         Me.Button2.Size = New System.Drawing.Size(75, 23)
         Me.Button2.TabIndex = 4
         Me.Button2.Text = "OK"
+        Me.ToolTip1.SetToolTip(Me.Button2, "Click to save your changes and close this window")
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Label1
@@ -170,4 +174,5 @@ Partial Class formOptionsToolTipsAndHelp
     Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 End Class
