@@ -23,9 +23,7 @@ Public Class form_ICAO_Region_Code
         Next
 
         If intSavedDataIsLoadedFlag = 1 Then
-            If intRegionIndex >= 0 And intRegionIndex < ComboBox1.Items.Count Then
-                ComboBox1.SelectedIndex = intRegionIndex
-            End If
+            ComboBox1.SelectedIndex = intRegionIndex
         End If
     End Sub
 

@@ -58,6 +58,7 @@ Friend Module Ui
                          failure = ex
                      Finally
                          OnDialog = Nothing
+                         CloseAll()
                          done.Set()
                      End Try
                  End Sub)
@@ -102,10 +103,14 @@ Friend Module Ui
         End If
     End Sub
 
-    Private Sub Fresh()
+    ''' <summary>Leaves no window open between tests, nor when the test run ends.</summary>
+    Private Sub CloseAll()
         For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
             f.Close()
         Next
+    End Sub
+
+    Private Sub Fresh()
         Messages.Clear()
         Dialogs.Clear()
         handled.Clear()
