@@ -51,9 +51,8 @@ Public Class Form1
                 Else
                     My.Settings.FSPath1 = sGetFSPath10 & "\scenery\global\scenery"
                 End If
-                ' FirstTimeUse becomes 1 only when at least one registry path was found. When
-                ' neither key exists, it stays 0 in this code, so the first-use block runs again
-                ' on the next start.
+                ' FirstTimeUse becomes 1 here when a registry path was found. When neither key
+                ' exists, it becomes 1 once the user has chosen the folders below.
                 My.Settings.FirstTimeUse = 1
                 My.Settings.Save()
             End If
@@ -65,6 +64,8 @@ Public Class Form1
             End If
             'Set the file names with which data-extra files will be stored and referred back
             formOptionsFileNames.ShowDialog()
+            My.Settings.FirstTimeUse = 1
+            My.Settings.Save()
         End If
 
         'Set the visibility of the original options LabelLinks

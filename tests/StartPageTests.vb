@@ -27,6 +27,9 @@ Public Class StartPageTests
                 Assert.IsType(Of formOptionsFSPath)(Dialogs(0))
                 Assert.IsType(Of formOptionsFileNames)(Dialogs(1))
                 Assert.Equal(scenery, Settings.FSPath1)
+                Forms.Form1.Close()
+                OpenStartPage()
+                Assert.Equal(2, Dialogs.Count)
             End Sub)
     End Sub
 

@@ -13,7 +13,9 @@ Friend Module Ui
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private uiThread As Threading.Thread
     Private ReadOnly handled As New HashSet(Of Form)
+    Private ReadOnly answered As New HashSet(Of Form)
     Private dialogFailure As Exception
+    Private stuck As Boolean
 
     ''' <summary>The text of every message box shown, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
@@ -62,7 +64,10 @@ Friend Module Ui
                          done.Set()
                      End Try
                  End Sub)
-        If Not done.Wait(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("The test did not finish within a minute; a dialog may have been left open.")
+        If stuck OrElse Not done.Wait(TimeSpan.FromSeconds(60)) Then
+            stuck = True
+            Throw New TimeoutException("A test did not finish within a minute; a dialog may have been left open.")
+        End If
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -77,30 +82,37 @@ Friend Module Ui
 
     ''' <summary>Answers the topmost modal form: a message box is read and closed, a dialog goes to OnDialog.</summary>
     Private Sub AnswerModal(ByVal sender As Object, ByVal e As EventArgs)
-        Dim top As Form = Nothing
-        For Each f As Form In Application.OpenForms
-            If f.Modal AndAlso f.Visible Then top = f
-        Next
-        If top Is Nothing Then Exit Sub
-        If top.GetType().Name = "MessageBoxForm" Then
-            Messages.Add(CStr(top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(top)))
-            top.Close()
-        ElseIf handled.Add(top) Then
-            Dialogs.Add(top)
-            ' Answered from the dialog's own message loop, where this timer can still tick for the
-            ' message boxes the answer opens.
-            Dim answer = OnDialog
-            top.BeginInvoke(Sub()
-                                Try
-                                    If answer IsNot Nothing Then answer(top) Else top.Close()
-                                Catch ex As Exception
-                                    dialogFailure = ex
-                                    top.Close()
-                                End Try
-                            End Sub)
-        Else
-            top.Close()
-        End If
+        ' An exception here would stop this timer for good, and the next dialog would never close.
+        Try
+            Dim top As Form = Nothing
+            For Each f As Form In Application.OpenForms
+                If f.Modal AndAlso f.Visible Then top = f
+            Next
+            If top Is Nothing Then Exit Sub
+            If top.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(top)))
+                top.Close()
+            ElseIf handled.Add(top) Then
+                Dialogs.Add(top)
+                ' Answered from the dialog's own message loop, where this timer can still tick for
+                ' the message boxes the answer opens.
+                Dim answer = OnDialog
+                top.BeginInvoke(Sub()
+                                    Try
+                                        If answer IsNot Nothing Then answer(top) Else top.Close()
+                                    Catch ex As Exception
+                                        dialogFailure = ex
+                                        top.Close()
+                                    Finally
+                                        answered.Add(top)
+                                    End Try
+                                End Sub)
+            ElseIf answered.Contains(top) Then
+                top.Close()
+            End If
+        Catch ex As Exception
+            dialogFailure = ex
+        End Try
     End Sub
 
     ''' <summary>Leaves no window open between tests, nor when the test run ends.</summary>
@@ -114,6 +126,7 @@ Friend Module Ui
         Messages.Clear()
         Dialogs.Clear()
         handled.Clear()
+        answered.Clear()
         dialogFailure = Nothing
         Root = Path.Combine(Path.GetTempPath(), "approach-tests", Guid.NewGuid().ToString("N"))
         Settings.Reset()
