@@ -36,9 +36,11 @@ Module ConvertCoordinates
         ' --- 
         ' --- Get rid of any funky characters that might be in the field
         ' --- 
+        strInitial = Trim(strInitial)
         strInitial = Replace(strInitial, ";", ":")
         strInitial = Replace(strInitial, "*", ":")
-        strInitial = Replace(strInitial, "-", ":")
+        ' A leading minus is the sign, not a separator.
+        strInitial = Microsoft.VisualBasic.Left(strInitial, 1) & Replace(Mid(strInitial, 2), "-", ":")
         strInitial = Replace(strInitial, "'", ":")
         strInitial = Replace(strInitial, """", ":")
         strInitial = Replace(strInitial, Chr(145), ":")
@@ -55,7 +57,7 @@ Module ConvertCoordinates
         ' --- 
         ' --- If last character is a colon, get rid of it!
         ' --- 
-        If Asc(Microsoft.VisualBasic.Right(strInitial, 1)) = 58 Then
+        If Microsoft.VisualBasic.Right(strInitial, 1) = ":" Then
             nLen = Len(strInitial)
             strInitial = Microsoft.VisualBasic.Left(strInitial, nLen - 1)
         End If

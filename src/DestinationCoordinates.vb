@@ -28,7 +28,9 @@ Module DestinationCoordinates
         tc0 = tc0 * 3.141592653589793 / 180
 
         lat2 = Math.Asin(Math.Sin(lat1) * Math.Cos(d) + Math.Cos(lat1) * Math.Sin(d) * Math.Cos(tc0))
-        lon2 = (lon1 - Math.Asin(Math.Sin(tc0) * Math.Sin(d) / Math.Cos(lat1)) + 3.141592653589793) Mod (2 * 3.141592653589793) - 3.141592653589793
+        ' VB's Mod keeps the sign of the dividend, so a full turn is added before the second Mod to
+        ' keep the result between -pi and pi across the 180th meridian.
+        lon2 = ((lon1 - Math.Asin(Math.Sin(tc0) * Math.Sin(d) / Math.Cos(lat1)) + 3.141592653589793) Mod (2 * 3.141592653589793) + 2 * 3.141592653589793) Mod (2 * 3.141592653589793) - 3.141592653589793
 
 
         'Convert Back to Degrees and String

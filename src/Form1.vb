@@ -8,8 +8,8 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Set before anything else runs. The implicit string-to-number conversions of saved data
-        ' later in this session then use "." as the decimal separator, whatever the Windows region
+        ' Set before anything else runs. The numbers written to saved data later in this session
+        ' then use "." as the decimal separator, which Val reads back, whatever the Windows region
         ' setting is.
         System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("en-us")
 
@@ -20,8 +20,8 @@ Public Class Form1
         If My.Settings.FirstTimeUse = 0 Then
             Dim sGetFSPath9 As String
             Dim sGetFSPath10 As String
-            ' True only when the FS9 key gave a path. It decides whether the FS10 path goes into
-            ' FSPath1 or FSPath2, and whether Cancel on the paths dialog may stop loading.
+            ' True once a registry path has gone into FSPath1. It decides whether the FS10 path goes
+            ' into FSPath1 or FSPath2, and whether Cancel on the paths dialog may stop loading.
             Dim boolFSPath1HasData As Boolean
             boolFSPath1HasData = False
 
@@ -50,6 +50,7 @@ Public Class Form1
                     My.Settings.FSPath2 = sGetFSPath10 & "\scenery\global\scenery"
                 Else
                     My.Settings.FSPath1 = sGetFSPath10 & "\scenery\global\scenery"
+                    boolFSPath1HasData = True
                 End If
                 ' FirstTimeUse becomes 1 here when a registry path was found. When neither key
                 ' exists, it becomes 1 once the user has chosen the folders below.
@@ -415,15 +416,15 @@ Public Class Form1
         'Reference Longitude (as entered)
         strAirportReferenceLongitudeAsEntered = myString(2)
         'Known airport elevation
-        intAirportAltitudeAsEntered = myString(3)
+        intAirportAltitudeAsEntered = Val(myString(3))
         'Units of Measurement for Altitude
-        intUnitsOfMeasurementAA = myString(4)
+        intUnitsOfMeasurementAA = Val(myString(4))
         'Magnetic Variation
-        intMagVar = myString(5)
+        intMagVar = Val(myString(5))
         'Region AsEntered name
         strRegionAsEntered = myString(6)
         'Region Index
-        intRegionIndex = myString(7)
+        intRegionIndex = Val(myString(7))
         '1st Runway Name
         strReciprocalName = myString(8)
         '1st Runway Designator
@@ -433,19 +434,19 @@ Public Class Form1
         '2nd Runway Designator
         strBaseDesignator = myString(11)
         ' Runway Length (as entered)
-        intRunwayLengthAsEntered = myString(12)
+        intRunwayLengthAsEntered = Val(myString(12))
         ' Unit of measurement for runway length
-        intUnitsOfMeasurementRW = myString(13)
+        intUnitsOfMeasurementRW = Val(myString(13))
         ' Reciprocal Displaced Threshold (as entered)
-        intReciprocalDisplacedThresholdAsEntered = myString(14)
+        intReciprocalDisplacedThresholdAsEntered = Val(myString(14))
         ' Unit of measurement for Reciprocal Displaced Threshold
-        intUnitsOfMeasurementReciprocalDT = myString(15)
+        intUnitsOfMeasurementReciprocalDT = Val(myString(15))
         ' Base Displaced Threshold (as entered)
-        intBaseDisplacedThresholdAsEntered = myString(16)
+        intBaseDisplacedThresholdAsEntered = Val(myString(16))
         ' Unit of measurement for Base Displaced Threshold
-        intUnitsOfMeasurementBaseDT = myString(17)
+        intUnitsOfMeasurementBaseDT = Val(myString(17))
         'Heading
-        intBaseTrueHeading = myString(18)
+        intBaseTrueHeading = Val(myString(18))
         'Runway Latitude (as entered)
         strRunwayLatitudeAsEntered = myString(19)
         'Runway Longitude (as entered)
@@ -455,16 +456,16 @@ Public Class Form1
         strReciprocalDeviator = myString(22)
         'GPS variables
         strUserFixNameBaseEnd = myString(23)
-        intGPSWaypointDistanceBase = myString(24)
-        intGPSWaypointDistanceBaseUnitsOfMeasurement = myString(25)
+        intGPSWaypointDistanceBase = Val(myString(24))
+        intGPSWaypointDistanceBaseUnitsOfMeasurement = Val(myString(25))
         strUserFixNameReciprocalEnd = myString(26)
-        intGPSWaypointDistanceReciprocal = myString(27)
-        intGPSWaypointDistanceReciprocalUnitsOfMeasurement = myString(28)
+        intGPSWaypointDistanceReciprocal = Val(myString(27))
+        intGPSWaypointDistanceReciprocalUnitsOfMeasurement = Val(myString(28))
         'ILS GPS chosen flags
-        intILSBaseEndIsChosen = myString(29)
-        intGPSBaseEndIsChosen = myString(30)
-        intILSReciprocalEndIsChosen = myString(31)
-        intGPSReciprocalEndIsChosen = myString(32)
+        intILSBaseEndIsChosen = Val(myString(29))
+        intGPSBaseEndIsChosen = Val(myString(30))
+        intILSReciprocalEndIsChosen = Val(myString(31))
+        intGPSReciprocalEndIsChosen = Val(myString(32))
 
         'Set the UserFixes flag to True when the UserFixes setting is True
         If My.Settings.UserFixes = True Then
@@ -1239,6 +1240,7 @@ Public Class Form1
         Me.LinkLabel29.LinkColor = System.Drawing.Color.Black
         Me.LinkLabel30.LinkColor = System.Drawing.Color.Black
         Me.LinkLabel31.LinkColor = System.Drawing.Color.Black
+        Me.LinkLabel32.LinkColor = System.Drawing.Color.Black
     End Function
 
     Public Function LinkLabelsWhite()
@@ -1273,6 +1275,7 @@ Public Class Form1
         Me.LinkLabel29.LinkColor = System.Drawing.Color.White
         Me.LinkLabel30.LinkColor = System.Drawing.Color.White
         Me.LinkLabel31.LinkColor = System.Drawing.Color.White
+        Me.LinkLabel32.LinkColor = System.Drawing.Color.White
     End Function
 
     Public Function LinkLabelsWindowsScheme()

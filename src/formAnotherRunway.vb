@@ -11,8 +11,6 @@ Public Class formAnotherRunway
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        formRunwayInformation.Top = Me.Top
-        formRunwayInformation.Left = Me.Left
         ' Closing the runway and approach pages, when they exist, makes the next access create
         ' fresh ones, so the new runway starts with empty fields.
         If formRunwayInformation.Created = True Then
@@ -22,6 +20,9 @@ Public Class formAnotherRunway
             formChooseApproaches.Close()
         End If
         intAnotherRunwayFlag = 1
+        ' Set after the Close above, so the fresh page opens where this one is.
+        formRunwayInformation.Top = Me.Top
+        formRunwayInformation.Left = Me.Left
         Me.Visible = False
         formRunwayInformation.Visible = True
         formRunwayInformation.ComboBox1.Focus()

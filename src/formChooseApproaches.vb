@@ -146,6 +146,21 @@ Public Class formChooseApproaches
             End If
         End If
 
+        'Check that the GPS waypoint distances are numbers
+        If CheckBox2.Checked = True And IsNumeric(TextBox3.Text) = False Then
+            PictureBox1.Visible = True
+            TextBox3.Focus()
+            MsgBox("Enter the distance of the GPS waypoint from the runway threshold as a number")
+            Exit Sub
+        End If
+
+        If CheckBox4.Checked = True And IsNumeric(TextBox4.Text) = False Then
+            PictureBox2.Visible = True
+            TextBox4.Focus()
+            MsgBox("Enter the distance of the GPS waypoint from the runway threshold as a number")
+            Exit Sub
+        End If
+
         'Set the numerical and actual deviators
         '(Base End)
         If RadioButton1.Checked = True Then intBaseDeviator = 0
@@ -202,8 +217,6 @@ Public Class formChooseApproaches
         'Set the user distance for the GPS waypoints
         'Base End
         If CheckBox2.Checked = True Then
-            ' CDbl throws if the box does not hold a number. By then the go-around and chosen
-            ' flags above have already been updated.
             intGPSWaypointDistanceBase = CDbl(TextBox3.Text)
             ' The index follows the designer's item order: nm is 0, m is 1 and km is 2. It is -1
             ' if nothing is selected.
@@ -628,7 +641,6 @@ Public Class formChooseApproaches
             TextBox1.Focus()
         Else
             TextBox1.Visible = False
-            Label1.Visible = False
             Label7.Visible = False
             TextBox3.Visible = False
             ComboBox1.Visible = False

@@ -35,6 +35,11 @@ Public Class formOptionsFSPath
         If My.Settings.FSPath4 = vbNullString Then
             Button16.Enabled = False
         End If
+        ' A Copy button copies into the saved path, so it is enabled only while that path is set.
+        Button12.Enabled = My.Settings.FSPath1 <> vbNullString
+        Button13.Enabled = My.Settings.FSPath2 <> vbNullString
+        Button14.Enabled = My.Settings.FSPath3 <> vbNullString
+        Button17.Enabled = My.Settings.FSPath4 <> vbNullString
         If TextBox1.Text <> vbNullString And Directory.Exists(TextBox1.Text) Then
             PictureBox1.Visible = False
         End If
@@ -64,6 +69,7 @@ Public Class formOptionsFSPath
             TextBox1.Text = FolderBrowserDialog1.SelectedPath
             If TextBox1.Text <> vbNullString Then
                 Button8.Enabled = True
+                Button12.Enabled = True
                 My.Settings.FSPath1 = TextBox1.Text
                 My.Settings.Save()
                 Me.Update()
@@ -229,6 +235,7 @@ Public Class formOptionsFSPath
             TextBox2.Text = FolderBrowserDialog1.SelectedPath
             If TextBox2.Text <> vbNullString Then
                 Button9.Enabled = True
+                Button13.Enabled = True
                 My.Settings.FSPath2 = TextBox2.Text
                 My.Settings.Save()
                 Me.Update()
@@ -241,6 +248,7 @@ Public Class formOptionsFSPath
             TextBox3.Text = FolderBrowserDialog1.SelectedPath
             If TextBox3.Text <> vbNullString Then
                 Button10.Enabled = True
+                Button14.Enabled = True
                 My.Settings.FSPath3 = TextBox3.Text
                 My.Settings.Save()
                 Me.Update()
@@ -449,6 +457,7 @@ Public Class formOptionsFSPath
             TextBox4.Text = FolderBrowserDialog1.SelectedPath
             If TextBox4.Text <> vbNullString Then
                 Button16.Enabled = True
+                Button17.Enabled = True
                 My.Settings.FSPath4 = TextBox4.Text
                 My.Settings.Save()
                 Me.Update()

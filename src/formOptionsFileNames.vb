@@ -31,16 +31,18 @@ Public Class formOptionsFileNames
         ' Comparing a String with Nothing treats Nothing and "" alike, so an empty setting adds no
         ' underscore.
         If My.Settings.FileNamePrefix <> Nothing Then
-            TextBox1.Text = My.Settings.FileNamePrefix
             Label4.Text = My.Settings.FileNamePrefix & "_" & Label4.Text
         End If
 
         If My.Settings.FileNameSuffix <> Nothing Then
-            TextBox2.Text = My.Settings.FileNameSuffix
             Label4.Text = Label4.Text & "_" & My.Settings.FileNameSuffix
         End If
 
         Label4.Text = Label4.Text & ".BGL"
+
+        ' Filled last: their TextChanged handlers rebuild the same preview from both boxes.
+        TextBox1.Text = My.Settings.FileNamePrefix
+        TextBox2.Text = My.Settings.FileNameSuffix
 
     End Sub
 

@@ -25,6 +25,12 @@ Public Class OptionsTests
         Run(Sub()
                 File.WriteAllText(Path.Combine(Settings.BGLBackupPath, "KSEA_16R_34L.bgl"), "BGLS")
                 File.WriteAllText(Path.Combine(Settings.BGLBackupPath, "EGLL_09L_27R.bgl"), "BGLS")
+                OnDialog = Sub(d)
+                               Assert.True(DirectCast(d, formOptionsFSPath).Button12.Enabled)
+                               Assert.False(DirectCast(d, formOptionsFSPath).Button13.Enabled)
+                               d.Close()
+                           End Sub
+                Press(OpenStartPage().LinkLabel24)
                 Dim dialog = Forms.formOptionsFSPath
                 Press(dialog.Button12)
                 Assert.Equal({"EGLL_09L_27R.bgl", "KSEA_16R_34L.bgl"}, Names(Settings.FSPath1, "*.bgl"))
@@ -39,8 +45,11 @@ Public Class OptionsTests
     <Fact>
     Public Sub FileNames_PreviewAndSavedPrefixAndSuffixNameTheFiles()
         Run(Sub()
+                Settings.FileNamePrefix = "OLD"
+                Settings.FileNameSuffix = "V1"
                 OnDialog = Sub(d)
                                Dim dialog = DirectCast(d, formOptionsFileNames)
+                               Assert.Equal("OLD_KSEA_16R_34L_V1.BGL", dialog.Label4.Text)
                                dialog.TextBox1.Text = "MY"
                                dialog.TextBox2.Text = "V2"
                                Assert.Equal("MY_KSEA_16R_34L_V2.BGL", dialog.Label4.Text)

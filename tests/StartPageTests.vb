@@ -34,6 +34,28 @@ Public Class StartPageTests
     End Sub
 
     <Fact>
+    Public Sub FirstUse_WithOnlyFsxFound_CancelStillOpensTheStartPage()
+        Run(Sub()
+                Settings.FirstTimeUse = 0
+                Settings.MRU1 = "KSEA_16R_34L"
+                Dim fsx = Folder("FSX")
+                Dim key = "SOFTWARE\Microsoft\Microsoft Games\Flight Simulator\10.0"
+                Microsoft.Win32.Registry.LocalMachine.CreateSubKey(key).SetValue("SetupPath", fsx)
+                OnDialog = Sub(dialog)
+                               If TypeOf dialog Is formOptionsFSPath Then Press(Forms.formOptionsFSPath.Button3)
+                           End Sub
+                Try
+                    OpenStartPage()
+                Finally
+                    Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree(key)
+                End Try
+                Assert.Equal(fsx & "\scenery\global\scenery", Settings.FSPath1)
+                Assert.IsType(Of formOptionsFileNames)(Dialogs(1))
+                Assert.Equal("KSEA_16R_34L", Forms.Form1.LinkLabel3.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Start_WithTheBackupFolderGone_SendsTheUserToItsDialog()
         Run(Sub()
                 Settings.BGLBackupPath = Path.Combine(Root, "gone")

@@ -44,6 +44,8 @@ Friend Module Ui
     ''' <summary>Runs body on the UI thread after closing every form and resetting the settings.</summary>
     Public Sub Run(ByVal body As Action)
         If uiThread Is Nothing Then
+            ' Mono keeps HKEY_LOCAL_MACHINE in files; the tests' keys go to a folder of their own.
+            Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "approach-tests", "registry")).FullName)
             uiThread = New Threading.Thread(AddressOf Pump)
             uiThread.SetApartmentState(Threading.ApartmentState.STA)
             uiThread.IsBackground = True

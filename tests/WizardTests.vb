@@ -50,6 +50,20 @@ Public Class WizardTests
     End Sub
 
     <Fact>
+    Public Sub MruLink_WithAnEmptyNumberInTheSavedData_OpensTheWizardWithZero()
+        Run(Sub()
+                OpenStartPage()
+                CreateApproaches()
+                Press(Forms.formAnotherRunway.Button5)
+                Dim saved = Path.Combine(Settings.SavedDataPath, "KSEA_16R_34L.txt")
+                File.WriteAllText(saved, File.ReadAllText(saved).Replace("MagVar=18", "MagVar="))
+                Press(Forms.Form1.LinkLabel3)
+                Assert.True(Forms.formAirportInformation.Visible)
+                Assert.Equal("0", Forms.formAirportInformation.TextBox5.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub MruLink_ForAMissingFile_SaysSoAndStaysOnTheStartPage()
         Run(Sub()
                 Settings.MRU1 = "KSEA_16R_34L"
@@ -193,12 +207,16 @@ Public Class WizardTests
                 approaches.TextBox1.Text = "FI16R"
                 Press(approaches.Button2)
                 Assert.Contains("You cannot use FI16R as the GPS waypoint name for Runway 16R", Messages(1))
+                approaches.TextBox1.Text = "GPS16"
+                approaches.TextBox3.Text = ""
+                Press(approaches.Button2)
+                Assert.Contains("as a number", Messages(2))
                 Assert.False(Forms.formAnotherRunway.Visible)
             End Sub)
     End Sub
 
     <Fact>
-    Public Sub SouthernAndEasternCoordinates_PutTheWaypointsOnTheApproachSide()
+    Public Sub SouthernAndEasternCoordinates_PutTheWaypointsOnTheApproachSide_AndPastTheDateLineInTheWest()
         Run(Sub()
                 OpenStartPage()
                 Press(Forms.Form1.LinkLabel1)
@@ -211,6 +229,10 @@ Public Class WizardTests
                 Press(airport.Button2)
                 Assert.Equal("S33.946111", strAirportReferenceLatitude)
                 Assert.Equal("E151.177166", strAirportReferenceLongitude)
+                Press(Forms.formRunwayInformation.Button1)
+                airport.TextBox2.Text = " -33:56:46"
+                Press(airport.Button2)
+                Assert.Equal("-33.946111", strAirportReferenceLatitude)
                 Dim runway = Forms.formRunwayInformation
                 runway.ComboBox1.SelectedItem = "16"
                 runway.TextBox1.Text = "167"
@@ -226,6 +248,20 @@ Public Class WizardTests
                 Assert.True(waypoint.Success, xml)
                 Assert.InRange(CDbl(waypoint.Groups(1).Value), 33.8, 33.94)
                 Assert.InRange(CDbl(waypoint.Groups(2).Value), 151.14, 151.16)
+                Press(Forms.formAnotherRunway.Button1)
+                runway = Forms.formRunwayInformation
+                runway.ComboBox1.SelectedItem = "27"
+                runway.TextBox1.Text = "270"
+                runway.TextBox2.Text = "9000"
+                runway.TextBox5.Text = "S16 41"
+                runway.TextBox6.Text = "E179 58.5"
+                Press(runway.Button2)
+                Forms.formChooseApproaches.CheckBox2.Checked = True
+                Press(Forms.formChooseApproaches.Button2)
+                xml = File.ReadAllText(Path.Combine(AppFolder, "BGLComp", "YSSY_27_09.xml"))
+                Dim pastTheDateLine = Text.RegularExpressions.Regex.Match(xml, "waypointIdent=""WP27""\s+lat=""S[\d.]+""\s+lon=""W([\d.]+)""")
+                Assert.True(pastTheDateLine.Success, xml)
+                Assert.InRange(CDbl(pastTheDateLine.Groups(1).Value), 179.85, 179.95)
             End Sub)
     End Sub
 
