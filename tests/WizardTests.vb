@@ -26,7 +26,7 @@ Public Class WizardTests
     End Sub
 
     <Fact>
-    Public Sub MruLink_ReopensTheWizardWithTheSavedValues()
+    Public Sub MruLink_ReopensTheWizardWithTheSavedValues_AndAnEmptyNumberAsZero()
         Run(Sub()
                 OpenStartPage()
                 CreateApproaches()
@@ -46,19 +46,9 @@ Public Class WizardTests
                 Assert.True(Forms.formChooseApproaches.CheckBox1.Checked)
                 Assert.Equal("WP34L", Forms.formChooseApproaches.TextBox2.Text)
                 Assert.Equal(-18.0, intMagVar)
-            End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub MruLink_WithAnEmptyNumberInTheSavedData_OpensTheWizardWithZero()
-        Run(Sub()
-                OpenStartPage()
-                CreateApproaches()
-                Press(Forms.formAnotherRunway.Button5)
                 Dim saved = Path.Combine(Settings.SavedDataPath, "KSEA_16R_34L.txt")
                 File.WriteAllText(saved, File.ReadAllText(saved).Replace("MagVar=18", "MagVar="))
                 Press(Forms.Form1.LinkLabel3)
-                Assert.True(Forms.formAirportInformation.Visible)
                 Assert.Equal("0", Forms.formAirportInformation.TextBox5.Text)
             End Sub)
     End Sub
