@@ -26,12 +26,12 @@ Public Class formCompile
         CheckBox3.Visible = (My.Settings.FSPath3 <> Nothing)
         CheckBox4.Visible = (My.Settings.FSPath4 <> Nothing)
 
-        ' Choices saved with a loaded approach are ticked again.
+        ' Choices saved with a loaded approach are ticked again, while their folder is still set.
         If boolSavedDataExtraIsLoaded = True Then
-            CheckBox1.Checked = boolCopyToFSInstallation1
-            CheckBox2.Checked = boolCopyToFSInstallation2
-            CheckBox3.Checked = boolCopyToFSInstallation3
-            CheckBox4.Checked = boolCopyToFSInstallation4
+            CheckBox1.Checked = boolCopyToFSInstallation1 And My.Settings.FSPath1 <> Nothing
+            CheckBox2.Checked = boolCopyToFSInstallation2 And My.Settings.FSPath2 <> Nothing
+            CheckBox3.Checked = boolCopyToFSInstallation3 And My.Settings.FSPath3 <> Nothing
+            CheckBox4.Checked = boolCopyToFSInstallation4 And My.Settings.FSPath4 <> Nothing
             TextBox1.Text = strUserDefinedSceneryFolder
             CheckBox5.Checked = (strUserDefinedSceneryFolder <> "")
         End If

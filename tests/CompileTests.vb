@@ -13,9 +13,11 @@ Public Class CompileTests
         Run(Sub()
                 Settings.KeepXMLFiles = True
                 Dim own = Folder("Own scenery")
+                Settings.FSPath2 = Folder("FSX scenery")
                 GoToCompile()
                 Dim compile = Forms.formCompile
                 compile.CheckBox1.Checked = True
+                compile.CheckBox2.Checked = True
                 compile.CheckBox5.Checked = True
                 compile.TextBox1.Text = own
                 Press(compile.Button1)
@@ -25,12 +27,13 @@ Public Class CompileTests
                 Assert.Equal({"KSEA_16R_34L.bgl"}, Names(Settings.BGLBackupPath, "*.bgl"))
                 Assert.Equal({"KSEA_16R_34L.xml"}, Names(Settings.KeepXMLFilesPath, "*.xml"))
                 Assert.Empty(Directory.GetFiles(Path.Combine(AppFolder, "BGLComp"), "*.xml"))
-                Assert.EndsWith("CopyToFSInstallation1=True" & vbCrLf & "CopyToFSInstallation2=False" & vbCrLf & "CopyToFSInstallation3=False" & vbCrLf & "CopyToFSInstallation4=False" & vbCrLf & "UserDefinedSceneryFolder=" & own & vbCrLf, SavedData("KSEA_16R_34L"))
+                Assert.EndsWith("CopyToFSInstallation1=True" & vbCrLf & "CopyToFSInstallation2=True" & vbCrLf & "CopyToFSInstallation3=False" & vbCrLf & "CopyToFSInstallation4=False" & vbCrLf & "UserDefinedSceneryFolder=" & own & vbCrLf, SavedData("KSEA_16R_34L"))
                 Assert.Equal(0, intNumberOfApproaches)
                 Press(compile.Button5)
                 Assert.Contains("compiled to KSEA_16R_34L.bgl", compile.TextBox2.Text)
 
                 Press(compile.Button6)
+                Settings.FSPath2 = ""
                 Press(Forms.Form1.LinkLabel3)
                 Press(Forms.formAirportInformation.Button2)
                 Press(Forms.formRunwayInformation.Button2)
@@ -38,6 +41,7 @@ Public Class CompileTests
                 Press(Forms.formChooseApproaches.Button2)
                 Press(Forms.formAnotherRunway.Button3)
                 Assert.True(Forms.formCompile.CheckBox1.Checked)
+                Assert.False(Forms.formCompile.CheckBox2.Checked)
                 Assert.Equal(own, Forms.formCompile.TextBox1.Text)
             End Sub)
     End Sub
