@@ -23,19 +23,19 @@ Module DestinationCoordinates
         d = b / 3437.746771
 
 
-        lat1 = lat1 * 3.141592653589793 / 180
-        lon1 = lon1 * 3.141592653589793 / 180
-        tc0 = tc0 * 3.141592653589793 / 180
+        lat1 = lat1 * Math.PI / 180
+        lon1 = lon1 * Math.PI / 180
+        tc0 = tc0 * Math.PI / 180
 
         lat2 = Math.Asin(Math.Sin(lat1) * Math.Cos(d) + Math.Cos(lat1) * Math.Sin(d) * Math.Cos(tc0))
         ' VB's Mod keeps the sign of the dividend, so a full turn is added before the second Mod to
         ' keep the result between -pi and pi across the 180th meridian.
-        lon2 = ((lon1 - Math.Asin(Math.Sin(tc0) * Math.Sin(d) / Math.Cos(lat1)) + 3.141592653589793) Mod (2 * 3.141592653589793) + 2 * 3.141592653589793) Mod (2 * 3.141592653589793) - 3.141592653589793
+        lon2 = ((lon1 - Math.Asin(Math.Sin(tc0) * Math.Sin(d) / Math.Cos(lat1)) + Math.PI) Mod (2 * Math.PI) + 2 * Math.PI) Mod (2 * Math.PI) - Math.PI
 
 
         'Convert Back to Degrees and String
-        lat2 = lat2 * 180 / 3.141592653589793
-        lon2 = lon2 * 180 / 3.141592653589793
+        lat2 = lat2 * 180 / Math.PI
+        lon2 = lon2 * 180 / Math.PI
 
 
         LatitudeString = CStr(lat2)
