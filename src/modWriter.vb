@@ -359,7 +359,7 @@ Module modWriter
             objStreamWriter.Close()
         Finally
             If Not (objStreamWriter Is Nothing) Then
-                DirectCast(objStreamWriter, IDisposable).Dispose()
+                objStreamWriter.Dispose()
             End If
         End Try
     End Function
